@@ -10,6 +10,8 @@ Module Procedure
     Public vet_mag(,) As String
     Public str_conn As String
     Public con As OleDb.OleDbConnection
+    Public str_conn_danea_new As String = ""
+    Public str_conn_danea_access As String = ""
 
     Private Declare Auto Function GetPrivateProfileString Lib "kernel32.dll" (ByVal lpApplicationName As String,
             ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String,
@@ -65,6 +67,21 @@ Module Procedure
         End If
         Return IIf(i = 0, False, True)
     End Function
+
+    Public Sub leggi_impostazioni()
+        ' Reads the settings file as Form1_Load does, then builds both connection strings from
+        ' Percorso: Firebird for archives from 2017.36, OleDb for the older Access ones.
+        If System.IO.File.Exists("C:\DaneaToBman\Impostazioni.ini") Then
+            percorsodanea = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "Percorso", "", False)
+            versionedanea = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "Versione", "", False)
+            chiaveapi = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "ChiaveAPI", "", False)
+            versioneAnagrafica = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "VersioneAnagrafica", "", False)
+            If versioneAnagrafica = "" Then versioneAnagrafica = "V3"
+        End If
+
+        str_conn_danea_new = "User=SYSDBA;Password=masterkey;Database=" & percorsodanea & ";DataSource=localhost;Port=3050;Dialect=3;Charset=UTF8;ServerType=0"
+        str_conn_danea_access = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & percorsodanea
+    End Sub
 
     Public Function apri_db_danea_new(Optional messaggio As Integer = 0,
                                       Optional new_str_conn_mexal As String = "") As String
@@ -195,23 +212,29 @@ Module Procedure
     End Function
 
 
-    Public Sub crea_vettori_settori(ByVal idart As Integer, ByRef seriali() As String)
+    ''' <summary>
+    ''' giacenza receives the article's stock: loaded less unloaded over all its movements that the
+    ''' warehouse filter keeps.
+    ''' </summary>
+    Public Sub crea_vettori_settori(ByVal idart As Integer, ByRef seriali() As String, Optional ByRef giacenza As Integer = 0)
         Dim dati As DataTable
         Dim qt_caricata, qt_scaricata, qt As Integer
         Dim add_mag As String = ""
         ' The warehouse filter applies only when the second entry of cmb_mag_danea is selected.
-        ' Row i of vet_mag lists the warehouses for vet_bman(i), and the non-empty ones are ORed.
+        ' Row k of vet_mag lists the warehouses of the k-th deposit in Form1.cmb, as frm_mag
+        ' stores them, so the selected deposit's row is read when vet_bman holds it. The
+        ' non-empty ones are ORed.
         ' For example, "A" and "B" give " AND (Magazz='A' OR Magazz='B')". With no non-empty
         ' entries, no filter is added.
         If Form1.cmb_mag_danea.SelectedIndex = 1 Then
             For i = 0 To i_bman - 1
                 If Form1.cmb.Text = isn(vet_bman(i)) Then
                     For j = 0 To UBound(vet_mag, 2)
-                        If isn(vet_mag(i, j)) <> "" Then
+                        If isn(vet_mag(Form1.cmb.SelectedIndex, j)) <> "" Then
                             If add_mag = "" Then
-                                add_mag = " AND (Magazz='" & Radd(isn(vet_mag(i, j))) & "'"
+                                add_mag = " AND (Magazz='" & Radd(isn(vet_mag(Form1.cmb.SelectedIndex, j))) & "'"
                             Else
-                                add_mag = add_mag & " OR Magazz='" & Radd(isn(vet_mag(i, j))) & "'"
+                                add_mag = add_mag & " OR Magazz='" & Radd(isn(vet_mag(Form1.cmb.SelectedIndex, j))) & "'"
                             End If
                         End If
                     Next
@@ -228,12 +251,14 @@ Module Procedure
         End If
 
         Dim indice As Integer = 0
+        giacenza = 0
         For i = 0 To dati.Rows.Count - 1
             ' Int rounds the sums down to whole numbers. A non-numeric sum, such as NULL, counts
             ' as zero.
             If IsNumeric(dati.Rows(i)(1)) Then qt_caricata = Int(dati.Rows(i)(1)) Else qt_caricata = 0
             If IsNumeric(dati.Rows(i)(2)) Then qt_scaricata = Int(dati.Rows(i)(2)) Else qt_scaricata = 0
             qt = qt_caricata - qt_scaricata
+            giacenza = giacenza + qt
             ' Only lots with positive net stock and a non-empty name are kept. Loaded 10 and
             ' unloaded 3 gives 7, so the lot is listed. Loaded 5 and unloaded 5 gives 0, so it is
             ' skipped.
@@ -362,11 +387,11 @@ Module Procedure
             For i = 0 To i_bman - 1
                 If Form1.cmb.Text = isn(vet_bman(i)) Then
                     For j = 0 To UBound(vet_mag, 2)
-                        If isn(vet_mag(i, j)) <> "" Then
+                        If isn(vet_mag(Form1.cmb.SelectedIndex, j)) <> "" Then
                             If add_mag = "" Then
-                                add_mag = " AND (Magazz='" & Radd(isn(vet_mag(i, j))) & "'"
+                                add_mag = " AND (Magazz='" & Radd(isn(vet_mag(Form1.cmb.SelectedIndex, j))) & "'"
                             Else
-                                add_mag = add_mag & " OR Magazz='" & Radd(isn(vet_mag(i, j))) & "'"
+                                add_mag = add_mag & " OR Magazz='" & Radd(isn(vet_mag(Form1.cmb.SelectedIndex, j))) & "'"
                             End If
                         End If
                     Next
@@ -482,6 +507,158 @@ Module Procedure
             lista_varianti = ""
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Runs a query on the archive that apri_db_danea_new opened: with the names in dpa quoting on
+    ''' Firebird, without it on the older Access archives.
+    ''' </summary>
+    Public Function leggi_danea(ByVal sql As String) As DataTable
+        If versionedanea <> "V" Then
+            Return crea_table(sql, con_danea_new)
+        Else
+            Return crea_table(Replace(sql, dpa, ""), con_danea)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' The Danea article fields sent in Bman's opzionale1..N, each as column and name: the
+    ''' description first, then the other article fields, then the extra fields by the names the
+    ''' archive gives them. importa_campi and importa_articoliV3 both follow this order.
+    ''' </summary>
+    Public Function campi_opzionali() As List(Of String())
+        Dim campi As New List(Of String()) From {New String() {"Descrizione", "Descrizione"}, New String() {"Produttore", "Produttore"}, New String() {"UM", "Unità di misura"}, New String() {"Note", "Note"}}
+        Dim dati As DataTable = leggi_danea("SELECT " & dpa & "NumCampo" & dpa & "," & dpa & "NomeCampo" & dpa & " FROM " & dpa & "TCampiExtra" & dpa & " ORDER BY " & dpa & "NumCampo" & dpa)
+        For i As Integer = 0 To dati.Rows.Count - 1
+            If isn(dati.Rows(i)(1)) <> "" Then campi.Add(New String() {"Extra" & dati.Rows(i)(0), isn(dati.Rows(i)(1))})
+        Next
+        Return campi
+    End Function
+
+    Public Sub importa_listini(ByVal franchising As Boolean)
+        Dim dati As DataTable = leggi_danea("SELECT " & dpa & "NomeListino" & dpa & " FROM " & dpa & "TListini" & dpa & " ORDER BY " & dpa & "NumListino" & dpa)
+        Form1.ProgressBar1.Maximum = dati.Rows.Count
+        For i As Integer = 0 To dati.Rows.Count - 1
+            Dim nome As String = isn(dati.Rows(i)(0))
+            Try
+                Dim risposta As Integer = bmanservice.InsertListinoSconto(chiaveapi, nome, franchising)
+                If risposta < 1 Then errori_log = errori_log & "Listino '" & nome & "': rifiutato da Bman (risposta " & risposta & ")" & vbNewLine
+            Catch ex As Exception
+                errori_log = errori_log & "Listino '" & nome & "': " & ex.Message & vbNewLine
+            End Try
+            Form1.ProgressBar1.Value = i + 1
+        Next
+    End Sub
+
+    Public Sub importa_campi()
+        Dim campi As List(Of String()) = campi_opzionali()
+        Dim campiUtilizzati(24) As Boolean
+        Dim nomiCampi(24) As String
+        For i As Integer = 0 To 24
+            campiUtilizzati(i) = i < campi.Count
+            nomiCampi(i) = If(i < campi.Count, campi(i)(1), "")
+        Next
+        Form1.ProgressBar1.Maximum = 1
+        Try
+            Dim risposta As Object = bmanservice.RenameCampiOpzionali(chiaveapi, campiUtilizzati, nomiCampi, 0)
+            If risposta < 1 Then errori_log = errori_log & "Campi opzionali: rifiutati da Bman (risposta " & risposta & ")" & vbNewLine
+        Catch ex As Exception
+            errori_log = errori_log & "Campi opzionali: " & ex.Message & vbNewLine
+        End Try
+        Form1.ProgressBar1.Value = 1
+    End Sub
+
+    Public Sub importa_iva()
+        Dim dati As DataTable = leggi_danea("SELECT " & dpa & "CodIva" & dpa & "," & dpa & "Aliquota" & dpa & "," & dpa & "Descrizione" & dpa & "," & dpa & "DescrizioneEstesa" & dpa & "," & dpa & "PercDetraibile" & dpa & " FROM " & dpa & "TCodIva" & dpa & " ORDER BY " & dpa & "CodIva" & dpa)
+        Form1.ProgressBar1.Maximum = dati.Rows.Count
+        For i As Integer = 0 To dati.Rows.Count - 1
+            Dim codice As String = isn(dati.Rows(i)("CodIva"))
+            Try
+                Dim risposta As Object = bmanservice.InsertUpdateIva(chiaveapi, codice, IIf(IsNumeric(dati.Rows(i)("Aliquota")), dati.Rows(i)("Aliquota"), 0), isn(dati.Rows(i)("Descrizione")), isn(dati.Rows(i)("DescrizioneEstesa")), IIf(IsNumeric(dati.Rows(i)("PercDetraibile")), dati.Rows(i)("PercDetraibile"), 0), 0, False)
+                If risposta < 1 Then errori_log = errori_log & "Aliquota IVA '" & codice & "': rifiutata da Bman (risposta " & risposta & ")" & vbNewLine
+            Catch ex As Exception
+                errori_log = errori_log & "Aliquota IVA '" & codice & "': " & ex.Message & vbNewLine
+            End Try
+            Form1.ProgressBar1.Value = i + 1
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' One insert per article into the deposit chosen in Form1: the V3 overload with the variants
+    ''' when VersioneAnagrafica is "V3", else the plain one with the size and colour matrices. The
+    ''' stock is sent only when giacenza is set.
+    ''' </summary>
+    Public Sub importa_articoliV3(ByVal giacenza As Boolean)
+        Dim deposito As String = Form1.cmb.Text
+        Dim id_deposito As Integer = Form1.cmb_id.Items(Form1.cmb.SelectedIndex)
+        Dim campi As List(Of String()) = campi_opzionali()
+        Dim dati As DataTable = leggi_danea("SELECT * FROM " & dpa & "TArticoli" & dpa & " ORDER BY " & dpa & "IDArticolo" & dpa)
+        Form1.ProgressBar1.Maximum = dati.Rows.Count
+        For i As Integer = 0 To dati.Rows.Count - 1
+            Dim articolo As DataRow = dati.Rows(i)
+            Dim idart As Integer = articolo("IDArticolo")
+            Dim codice As String = isn(articolo("CodArticolo"))
+            Try
+                Dim op(24) As String
+                For c As Integer = 0 To Math.Min(campi.Count, 25) - 1
+                    op(c) = isn(articolo(campi(c)(0)))
+                Next
+
+                Dim seriali() As String = New String() {}
+                Dim qt As Integer = 0
+                crea_vettori_settori(idart, seriali, qt)
+                If Not giacenza Then qt = 0
+
+                Dim prza As Double = IIf(IsNumeric(articolo("Prezzo1")), articolo("Prezzo1"), 0)
+                Dim przb As Double = IIf(IsNumeric(articolo("Prezzo2")), articolo("Prezzo2"), 0)
+                Dim przc As Double = IIf(IsNumeric(articolo("Prezzo3")), articolo("Prezzo3"), 0)
+                Dim categoria As String = isn(articolo("Categoria"))
+                Dim sottocategoria As String = isn(articolo("Sottocategoria"))
+                Dim iva As String = isn(articolo("CodIva"))
+
+                Dim id_bman As Integer
+                If versioneAnagrafica = "V3" Then
+                    Dim strVarianti As String = ""
+                    crea_lista_varianti_taglie_colori(codice, idart, strVarianti)
+                    id_bman = bmanservice.InsertAnagrafica(chiaveapi, deposito, id_deposito, codice, 0, New String() {}, op(0), op(1), op(2), op(3), op(4), op(5), op(6), op(7), op(8), op(9), op(10), op(11), op(12), op(13), op(14), op(15), op(16), op(17), op(18), op(19), op(20), op(21), op(22), op(23), op(24), categoria, sottocategoria, "", "", "", "", "", "", "", "", "", 0, 0, 0, 0, 0, False, prza, przb, przc, iva, 0, "", "", qt, 0, 0, "", "", "", "", "", "", False, "", "", "", False, "", False, False, Now, seriali, "", "", strVarianti)
+                Else
+                    Dim arrTaglie As String = "", arrColori As String = "", sottoscortaTC As String = "", riordinoTC As String = "", qtTc As String = "", codiciTC As String = ""
+                    crea_vettori_taglie_colori(codice, idart, arrTaglie, arrColori, sottoscortaTC, riordinoTC, qtTc, codiciTC)
+                    id_bman = bmanservice.InsertAnagrafica(chiaveapi, deposito, id_deposito, codice, 0, New String() {}, op(0), op(1), op(2), op(3), op(4), op(5), op(6), op(7), op(8), op(9), op(10), op(11), op(12), op(13), op(14), op(15), op(16), op(17), op(18), op(19), op(20), op(21), op(22), op(23), op(24), categoria, sottocategoria, "", "", "", "", "", "", "", "", "", 0, 0, 0, 0, 0, False, prza, przb, przc, iva, 0, "", "", qt, 0, 0, arrTaglie, arrColori, codiciTC, qtTc, sottoscortaTC, riordinoTC, False, "", "", "", False, "", False, False, Now, seriali)
+                End If
+
+                If id_bman < 1 Then
+                    errori_log = errori_log & "Articolo '" & codice & "' (IDArticolo " & idart & "): rifiutato da Bman (risposta " & id_bman & ")" & vbNewLine
+                ElseIf Form1.chkimmagini.Checked And Not IsDBNull(articolo("Immagine")) Then
+                    Using immagine As Image = Image.FromStream(New System.IO.MemoryStream(CType(articolo("Immagine"), Byte())))
+                        Dim risposta As Integer = bmanservice.InsertFotoAnagrafica(chiaveapi, id_bman, ImageToBase64(immagine, System.Drawing.Imaging.ImageFormat.Jpeg), True)
+                        If risposta < 1 Then errori_log = errori_log & "Immagine articolo '" & codice & "': rifiutata da Bman (risposta " & risposta & ")" & vbNewLine
+                    End Using
+                End If
+            Catch ex As Exception
+                errori_log = errori_log & "Articolo '" & codice & "' (IDArticolo " & idart & "): " & ex.Message & vbNewLine
+            End Try
+            Form1.ProgressBar1.Value = i + 1
+        Next
+    End Sub
+
+    Public Sub importa_contatti()
+        Dim deposito As String = Form1.cmb.Text
+        Dim id_deposito As Integer = Form1.cmb_id.Items(Form1.cmb.SelectedIndex)
+        Dim dati As DataTable = leggi_danea("SELECT * FROM " & dpa & "TAnagrafica" & dpa & " ORDER BY " & dpa & "IDAnagr" & dpa)
+        Form1.ProgressBar1.Maximum = dati.Rows.Count
+        For i As Integer = 0 To dati.Rows.Count - 1
+            Dim c As DataRow = dati.Rows(i)
+            Dim nome As String = isn(c("Nome"))
+            Try
+                ' tipoContatto: 2 for a supplier, 1 for a customer.
+                Dim risposta As Integer = bmanservice.InsertContatto(chiaveapi, deposito, id_deposito, IIf(isn(c("Tipo")) = "F", 2, 1), nome, "", "", "", isn(c("PartitaIva")), isn(c("CodFiscale")), "", "", isn(c("Indirizzo")), "", isn(c("Cap")), isn(c("Citta")), isn(c("Prov")), isn(c("Nazione")), isn(c("Pec")), isn(c("Email")), "", "", isn(c("Tel")), "", "", "", isn(c("Cell")), "", isn(c("Note")), "", "", "", "", "", "", "", "", False, "", False, "", False, False, "", "", "", False, False, "", False)
+                If risposta < 1 Then errori_log = errori_log & "Contatto '" & nome & "' (IDAnagr " & isn(c("IDAnagr")) & "): rifiutato da Bman (risposta " & risposta & ")" & vbNewLine
+            Catch ex As Exception
+                errori_log = errori_log & "Contatto '" & nome & "' (IDAnagr " & isn(c("IDAnagr")) & "): " & ex.Message & vbNewLine
+            End Try
+            Form1.ProgressBar1.Value = i + 1
+        Next
     End Sub
 
     ''' <summary>

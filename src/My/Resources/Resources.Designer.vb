@@ -82,6 +82,13 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property DrasaRa__2_() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("DrasaRa (2)", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property frecce_verso_basso() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("frecce-verso-basso", resourceCulture)

@@ -1,0 +1,138 @@
+' Helpers of the tests: one UI thread for all that touches the forms, dialogs answered by the
+' test itself, a fresh folder for the settings file, the Bman stand-in on the port of the service
+' setting, and the sample archive.
+Imports System.Threading
+Imports Newtonsoft.Json.Linq
+
+Public Module Ambiente
+
+    Public Const Archivio As String = "/var/lib/firebird/3.0/data/danea_esempio.eft"
+    Public Const FileImpostazioni As String = "C:\DaneaToBman\Impostazioni.ini"
+
+    Private ReadOnly coda As New Concurrent.BlockingCollection(Of Action)
+    Private ui As Thread
+    Private server As Process
+    Private registro As String
+
+    ''' <summary>Runs azione on the one UI thread, within two minutes, and rethrows what it throws.</summary>
+    Public Sub SuUI(azione As Action)
+        If ui Is Nothing Then
+            ui = New Thread(Sub()
+                                For Each a As Action In coda.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub) With {.IsBackground = True}
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.Start()
+        End If
+        Dim errore As Exception = Nothing
+        Dim fatto As New ManualResetEventSlim()
+        coda.Add(Sub()
+                     Try
+                         azione()
+                     Catch ex As Exception
+                         errore = ex
+                     End Try
+                     fatto.Set()
+                 End Sub)
+        If Not fatto.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("UI thread busy")
+        If errore IsNot Nothing Then Throw New Exception(errore.ToString(), errore)
+    End Sub
+
+    ''' <summary>
+    ''' Runs azione (on the UI thread) and hands each dialog that opens meanwhile the next answer:
+    ''' a DialogResult for a message box, an Action(Of Form) for another dialog. Without one, a
+    ''' message box gets OK and a dialog is closed. Returns the texts shown: a message box's
+    ''' message, the error log's content, another dialog's title.
+    ''' </summary>
+    Public Function Rispondendo(azione As Action, ParamArray risposte() As Object) As List(Of String)
+        Dim testi As New List(Of String)
+        Dim visti As New HashSet(Of Form)
+        Dim prossima As Integer = 0
+        Dim timer As New Windows.Forms.Timer With {.Interval = 150}
+        AddHandler timer.Tick,
+            Sub()
+                timer.Stop()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Modal OrElse Not f.Visible OrElse visti.Contains(f) Then Continue For
+                    visti.Add(f)
+                    Dim risposta As Object = If(prossima < risposte.Length, risposte(prossima), Nothing)
+                    prossima += 1
+                    Dim campo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    If campo IsNot Nothing Then
+                        testi.Add(campo.GetValue(f))
+                        f.DialogResult = If(risposta, DialogResult.OK)
+                    Else
+                        testi.Add(If(TypeOf f Is log_errori, CType(f, log_errori).RichTextBox1.Text, f.Text))
+                        If risposta Is Nothing Then f.Close() Else CType(risposta, Action(Of Form))(f)
+                    End If
+                Next
+                timer.Start()
+            End Sub
+        SuUI(Sub()
+                 timer.Start()
+                 Try
+                     azione()
+                 Finally
+                     timer.Dispose()
+                 End Try
+             End Sub)
+        Return testi
+    End Function
+
+    ''' <summary>Raises a control's event as the user's action would, e.g. Click or Activated.</summary>
+    Public Sub Solleva(controllo As Control, evento As String)
+        controllo.GetType().GetMethod("On" & evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(controllo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A new, empty working folder, where the program's settings file lands.</summary>
+    Public Sub NuovaCartella()
+        Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "daneatobman-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(cartella)
+        Environment.CurrentDirectory = cartella
+    End Sub
+
+    ''' <summary>
+    ''' Writes the settings file as the settings dialog does, resets the program's shared state and
+    ''' shows a new main form, which loads the settings and is handed back.
+    ''' </summary>
+    Public Function Avvia(Optional chiave As String = "chiave-attiva", Optional percorso As String = Archivio, Optional versioneAnagrafica As String = "V3") As Form1
+        AvviaServer()
+        NuovaCartella()
+        IO.Directory.CreateDirectory("C:\DaneaToBman\")
+        Procedure.IniWrite(FileImpostazioni, "Impostazioni", "Percorso", percorso)
+        Procedure.IniWrite(FileImpostazioni, "Impostazioni", "Versione", "N")
+        Procedure.IniWrite(FileImpostazioni, "Impostazioni", "ChiaveAPI", chiave)
+        Procedure.IniWrite(FileImpostazioni, "Impostazioni", "VersioneAnagrafica", versioneAnagrafica)
+        Dim principale As Form1 = Nothing
+        SuUI(Sub()
+                 Global.DaneaToBman.My.MyProject.Forms.Form1.Dispose()
+                 Procedure.chiaveapi = ""
+                 Procedure.i_bman = 0
+                 principale = Global.DaneaToBman.My.MyProject.Forms.Form1
+                 principale.Show()
+             End Sub)
+        Return principale
+    End Function
+
+    ''' <summary>Starts the Bman stand-in once, on the port of the service setting.</summary>
+    Public Sub AvviaServer()
+        If server IsNot Nothing Then Exit Sub
+        Dim radice As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(radice, "stubs"))
+            radice = IO.Path.GetDirectoryName(radice.TrimEnd("/"c))
+        Loop
+        registro = IO.Path.GetTempFileName()
+        Dim porta As Integer = New Uri(New it.bman.cloud1.bManApi().Url).Port
+        server = Process.Start(New ProcessStartInfo("mono", String.Join(" ", IO.Path.Combine(radice, "stubs/BmanServer/bin/Debug/net48/BmanServer.exe"), porta, IO.Path.Combine(radice, "stubs/BmanServer/conti.json"), registro)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        server.StandardOutput.ReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
+    End Sub
+
+    ''' <summary>The records the Bman stand-in accepts while azione runs.</summary>
+    Public Function Registrati(azione As Action) As List(Of JObject)
+        Dim prima As Integer = IO.File.ReadAllLines(registro).Length
+        azione()
+        Return IO.File.ReadAllLines(registro).Skip(prima).Select(Function(r) JObject.Parse(r)).ToList()
+    End Function
+End Module
