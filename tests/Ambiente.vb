@@ -53,8 +53,9 @@ Public Module Ambiente
         AddHandler timer.Tick,
             Sub()
                 timer.Stop()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse Not f.Visible OrElse visti.Contains(f) Then Continue For
+                ' The newest dialog is the one on top: a message box from a dialog's Load comes first.
+                Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not visti.Contains(x))
+                If f IsNot Nothing Then
                     visti.Add(f)
                     Dim risposta As Object = If(prossima < risposte.Length, risposte(prossima), Nothing)
                     prossima += 1
@@ -66,7 +67,7 @@ Public Module Ambiente
                         testi.Add(If(TypeOf f Is log_errori, CType(f, log_errori).RichTextBox1.Text, f.Text))
                         If risposta Is Nothing Then f.Close() Else CType(risposta, Action(Of Form))(f)
                     End If
-                Next
+                End If
                 timer.Start()
             End Sub
         SuUI(Sub()
@@ -134,5 +135,33 @@ Public Module Ambiente
         Dim prima As Integer = IO.File.ReadAllLines(registro).Length
         azione()
         Return IO.File.ReadAllLines(registro).Skip(prima).Select(Function(r) JObject.Parse(r)).ToList()
+    End Function
+
+    ''' <summary>Ticks a row's Sel box in one of frm_mag's grids, as the user's click stores it.</summary>
+    Public Sub Spunta(griglia As C1.Win.C1FlexGrid.C1FlexGrid, riga As Integer)
+        Dim tabella As DataGridView = griglia.Controls(0)
+        tabella.CurrentCell = tabella.Rows(riga - 1).Cells("Sel")
+        tabella.CurrentCell.Value = True
+    End Sub
+
+    ''' <summary>
+    ''' In frm_mag, opened as the user opens it (Giacenza ticked, "Associa" chosen), ticks the Bman
+    ''' deposit of a grid row, selects it, ticks the Danea warehouses of the grid rows given and
+    ''' saves. Returns what the dialogs showed.
+    ''' </summary>
+    Public Function Associa(principale As Form1, deposito As Integer, ParamArray magazzini() As Integer) As List(Of String)
+        Return Rispondendo(Sub()
+                               principale.chkgiacenza.Checked = True
+                               principale.cmb_mag_danea.SelectedIndex = 1
+                           End Sub,
+                           New Action(Of Form)(Sub(f)
+                                                   Dim associazione As frm_mag = f
+                                                   Spunta(associazione.flex_bman, deposito)
+                                                   Solleva(associazione.flex_bman, "Click")
+                                                   For Each m As Integer In magazzini
+                                                       Spunta(associazione.flex, m)
+                                                   Next
+                                                   associazione.SalvaToolStripMenuItem.PerformClick()
+                                               End Sub))
     End Function
 End Module

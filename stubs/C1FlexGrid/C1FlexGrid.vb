@@ -36,8 +36,8 @@ Namespace C1.Win.C1FlexGrid
             griglia.RowHeadersVisible = False
             Controls.Add(griglia)
             AddHandler griglia.CellClick, Sub(s, e) OnClick(EventArgs.Empty)
-            ' A tick is stored at once, then CellChecked reports its row.
-            AddHandler griglia.CurrentCellDirtyStateChanged, Sub(s, e) If griglia.IsCurrentCellDirty Then griglia.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            ' A tick by the user is stored at once, then CellChecked reports its row.
+            AddHandler griglia.CellContentClick, Sub(s, e) If TypeOf griglia.CurrentCell Is DataGridViewCheckBoxCell Then griglia.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler griglia.CellValueChanged, AddressOf griglia_CellValueChanged
             AddHandler griglia.DataBindingComplete, Sub(s, e)
                                                         For Each c As DataGridViewColumn In griglia.Columns
@@ -74,8 +74,7 @@ Namespace C1.Win.C1FlexGrid
         End Property
 
         Private Sub griglia_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
-            If e.RowIndex < 0 OrElse Not TypeOf griglia.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Exit Sub
-            RaiseEvent CellChecked(Me, New RowColEventArgs(e.RowIndex + 1, e.ColumnIndex))
+            If e.RowIndex >= 0 AndAlso TypeOf griglia.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then RaiseEvent CellChecked(Me, New RowColEventArgs(e.RowIndex + 1, e.ColumnIndex))
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
