@@ -4,6 +4,7 @@ Public Class AvvioTests
     Public Sub Lavvio_crea_Form1_e_lo_carica()
         SuUI(Sub()
                  NuovaCartella()
+                 Global.DaneaToBman.My.MyProject.Forms.Form1.Dispose()
                  Dim applicazione = Global.DaneaToBman.My.MyProject.Application
                  applicazione.GetType().GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(applicazione, Nothing)
                  Dim principale As Form = applicazione.GetType().GetProperty("MainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(applicazione)

@@ -13,7 +13,7 @@ cp "$runner"/*.dll "$runner"/xunit.console.exe $bin/
 cp $bin/DaneaToBman.exe.config $bin/xunit.console.exe.config
 if [ -z "$DISPLAY" ]; then
   Xvfb :98 -screen 0 1280x1024x24 & schermo=$!
-  trap 'kill $schermo' EXIT
+  trap 'kill $schermo 2>/dev/null || :' EXIT
   export DISPLAY=:98
   sleep 1
 fi
