@@ -8,5 +8,5 @@ apt-get update -q
 apt-get install -y -q mono-complete xvfb openbox firebird3.0-server firebird3.0-utils gcc
 if ! pgrep -x firebird >/dev/null; then
   printf "create or alter user SYSDBA password 'masterkey';\ncommit;\n" |
-    isql-fb -q -user SYSDBA /var/lib/firebird/3.0/system/security3.fdb
+    su firebird -s /bin/sh -c "isql-fb -q -user SYSDBA /var/lib/firebird/3.0/system/security3.fdb"
 fi
