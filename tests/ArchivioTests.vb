@@ -12,7 +12,7 @@ Public Class ArchivioTests
         Dim principale As Form1 = Avvia(percorso:="/var/lib/firebird/3.0/data/non_esiste.eft")
         SuUI(Sub()
                  Procedure.leggi_impostazioni()
-                 Assert.NotEqual("", Procedure.apri_db_danea_new(1, ""))
+                 Assert.Contains("non_esiste.eft", Procedure.apri_db_danea_new(1, ""))
              End Sub)
         Dim testi As List(Of String) = Rispondendo(Sub()
                                                        Solleva(principale, "Activated")
