@@ -7,11 +7,9 @@ Namespace C1.Win.C1FlexGrid
         Inherits EventArgs
 
         Public ReadOnly Row As Integer
-        Public ReadOnly Col As Integer
 
-        Public Sub New(row As Integer, col As Integer)
+        Public Sub New(row As Integer)
             Me.Row = row
-            Me.Col = col
         End Sub
     End Class
 
@@ -74,7 +72,7 @@ Namespace C1.Win.C1FlexGrid
         End Property
 
         Private Sub griglia_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
-            If e.RowIndex >= 0 AndAlso TypeOf griglia.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then RaiseEvent CellChecked(Me, New RowColEventArgs(e.RowIndex + 1, e.ColumnIndex))
+            If e.RowIndex >= 0 AndAlso TypeOf griglia.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then RaiseEvent CellChecked(Me, New RowColEventArgs(e.RowIndex + 1))
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
