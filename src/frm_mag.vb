@@ -92,7 +92,7 @@ Public Class frm_mag
         ' The tick is stored under the deposit selected on the left, so pick that deposit before
         ' ticking.
         vet(flex_bman.Row - 1, e.Row - 1) = flex.Item(e.Row, "Sel")
-        vet_mag(flex_bman.Row - 1, e.Row - 1) = flex.Item(e.Row, "Magazz")
+        vet_mag(flex_bman.Row - 1, e.Row - 1) = If(flex.Item(e.Row, "Sel"), flex.Item(e.Row, "Magazz"), "")
 
     End Sub
 

@@ -137,17 +137,17 @@ Public Module Ambiente
         Return IO.File.ReadAllLines(registro).Skip(prima).Select(Function(r) JObject.Parse(r)).ToList()
     End Function
 
-    ''' <summary>Ticks a row's Sel box in one of frm_mag's grids, as the user's click stores it.</summary>
+    ''' <summary>Ticks or unticks a row's Sel box in one of frm_mag's grids, as the user's click stores it.</summary>
     Public Sub Spunta(griglia As C1.Win.C1FlexGrid.C1FlexGrid, riga As Integer)
         Dim tabella As DataGridView = griglia.Controls(0)
         tabella.CurrentCell = tabella.Rows(riga - 1).Cells("Sel")
-        tabella.CurrentCell.Value = True
+        tabella.CurrentCell.Value = Not CBool(tabella.CurrentCell.Value)
     End Sub
 
     ''' <summary>
     ''' In frm_mag, opened as the user opens it (Giacenza ticked, "Associa" chosen), ticks the Bman
-    ''' deposit of a grid row, selects it, ticks the Danea warehouses of the grid rows given and
-    ''' saves. Returns what the dialogs showed.
+    ''' deposit of a grid row, selects it, ticks the Danea warehouses of the grid rows given (a row
+    ''' given twice is ticked, then unticked) and saves. Returns what the dialogs showed.
     ''' </summary>
     Public Function Associa(principale As Form1, deposito As Integer, ParamArray magazzini() As Integer) As List(Of String)
         Return Rispondendo(Sub()

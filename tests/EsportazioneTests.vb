@@ -105,8 +105,9 @@ Public Class EsportazioneTests
     <Fact>
     Public Sub La_giacenza_conta_solo_i_magazzini_associati_al_deposito()
         Dim principale As Form1 = Attiva()
-        ' Row 3 is the deposit "Outlet", row 1 the warehouse "Magazzino principale".
-        Associa(principale, 3, 1)
+        ' Row 3 is the deposit "Outlet", row 1 the warehouse "Magazzino principale"; row 2, "Negozio
+        ' centro", is ticked and then unticked.
+        Associa(principale, 3, 1, 2, 2)
         SuUI(Sub() principale.cmb.SelectedIndex = 2)
         Dim testi As List(Of String) = Nothing
         Dim registrati As List(Of JObject) = Esporta(principale, testi, principale.chkarticoli)
