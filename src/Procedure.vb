@@ -355,9 +355,9 @@ Module Procedure
                     dati = crea_table("SELECT CodBarre FROM TArticoliTaglieColori WHERE IDArticolo=" & idart & " AND Colore='" & Radd(arrColoriT(x)) & "' AND Taglia='" & Radd(arrTaglieT(y)) & "'", con_danea)
                 End If
 
-                If dati.Rows.Count = 0 Then
-                    ' With no barcode row, the code is built from the article code, the size and
-                    ' the first four characters of the colour. For example, "ABC", "M" and "Rosso"
+                If dati.Rows.Count = 0 OrElse IsDBNull(dati.Rows(0)(0)) Then
+                    ' With no barcode row, or a NULL barcode, the code is built from the article
+                    ' code, the size and the first four characters of the colour. For example, "ABC", "M" and "Rosso"
                     ' give "ABC/M/Ross".
                     arrCodBarre(x)(y) = codart & "/" & arrTaglieT(y) & "/" & Mid(arrColoriT(x), 1, 4)
                 Else
@@ -463,7 +463,7 @@ Module Procedure
                 End If
 
                 Dim codice_ean As String
-                If dati.Rows.Count = 0 Then
+                If dati.Rows.Count = 0 OrElse IsDBNull(dati.Rows(0)(0)) Then
                     codice_ean = codart & "/" & arrTaglieT(y) & "/" & Mid(arrColoriT(x), 1, 4)
                 Else
                     codice_ean = dati.Rows(0)(0)

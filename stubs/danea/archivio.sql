@@ -64,6 +64,7 @@ INSERT INTO "TArticoliColori" VALUES (1, 'Blu');
 INSERT INTO "TArticoliColori" VALUES (1, 'Rosso');
 INSERT INTO "TArticoliTaglieColori" VALUES (1, 'M', 'Blu', '8001234567890');
 INSERT INTO "TArticoliTaglieColori" VALUES (1, 'S', 'Rosso', '8001234567883');
+INSERT INTO "TArticoliTaglieColori" VALUES (1, 'L', 'Blu', NULL);
 
 INSERT INTO "TMovMagazz" VALUES (1, 1, 'Magazzino principale', 'S/Blu', 5, 0);
 INSERT INTO "TMovMagazz" VALUES (2, 1, 'Magazzino principale', 'M/Blu', 10, 3);
