@@ -25,8 +25,10 @@ Public Class log_errori
             mail.Bcc.Add("info@vendor.example")
 
             Dim SmtpMail As New System.Net.Mail.SmtpClient("smtp.mail.example", 25)
-            SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mail.example", "<SMTP_PASSWORD>")
+            SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mail.example", My.Settings.PasswordSmtp)
             SmtpMail.Port = 25
+            ' STARTTLS before the credentials and the log go out.
+            SmtpMail.EnableSsl = True
             ' Send blocks the window until the SMTP server answers or the attempt fails.
             SmtpMail.Send(mail)
 

@@ -65,7 +65,8 @@ Public Module Ambiente
                         f.DialogResult = If(risposta, DialogResult.OK)
                     Else
                         testi.Add(If(TypeOf f Is log_errori, CType(f, log_errori).RichTextBox1.Text, f.Text))
-                        If risposta Is Nothing Then f.Close() Else CType(risposta, Action(Of Form))(f)
+                        ' The answer runs after this tick, so that a dialog it opens gets the next answer.
+                        If risposta Is Nothing Then f.Close() Else f.BeginInvoke(risposta, f)
                     End If
                 End If
                 timer.Start()
@@ -116,13 +117,19 @@ Public Module Ambiente
         Return principale
     End Function
 
+    ''' <summary>The project's folder, the one that holds stubs/.</summary>
+    Public Function Radice() As String
+        Dim cartella As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.Directory.Exists(IO.Path.Combine(cartella, "stubs"))
+            cartella = IO.Path.GetDirectoryName(cartella.TrimEnd("/"c))
+        Loop
+        Return cartella
+    End Function
+
     ''' <summary>Starts the Bman stand-in once, on the port of the service setting.</summary>
     Public Sub AvviaServer()
         If server IsNot Nothing Then Exit Sub
-        Dim radice As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.Directory.Exists(IO.Path.Combine(radice, "stubs"))
-            radice = IO.Path.GetDirectoryName(radice.TrimEnd("/"c))
-        Loop
+        Dim radice As String = Ambiente.Radice()
         registro = IO.Path.GetTempFileName()
         Dim porta As Integer = New Uri(New it.bman.cloud1.bManApi().Url).Port
         server = Process.Start(New ProcessStartInfo("mono", String.Join(" ", IO.Path.Combine(radice, "stubs/BmanServer/bin/Debug/net48/BmanServer.exe"), porta, IO.Path.Combine(radice, "stubs/BmanServer/conti.json"), registro)) With {.UseShellExecute = False, .RedirectStandardOutput = True})

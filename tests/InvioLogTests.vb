@@ -2,9 +2,11 @@ Public Class InvioLogTests
 
     <Fact>
     Public Sub Invia_log_per_analisi_spedisce_il_log_al_server_di_posta()
-        ' The mail server on 127.0.0.1:25, named smtp.mail.example in /etc/hosts, as the start command runs it.
+        ' The mail server on 127.0.0.1:25, named smtp.mail.example in /etc/hosts, as the start command
+        ' runs it: stunnel, which takes the mail only after STARTTLS, before aiosmtpd.
         Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "posta-" & Guid.NewGuid().ToString("N"))
-        Dim posta As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox " & cartella) With {.UseShellExecute = False})
+        Dim posta As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox " & cartella) With {.UseShellExecute = False})
+        Dim tls As Process = Process.Start(New ProcessStartInfo("stunnel", IO.Path.Combine(Radice(), "stubs/posta/stunnel.conf")) With {.UseShellExecute = False, .RedirectStandardError = True})
         Try
             Dim attesa As Stopwatch = Stopwatch.StartNew()
             Do Until IO.Directory.Exists(IO.Path.Combine(cartella, "new")) AndAlso Ascolta()
@@ -36,6 +38,7 @@ Public Class InvioLogTests
             Next
         Finally
             posta.Kill()
+            tls.Kill()
         End Try
     End Sub
 

@@ -68,6 +68,14 @@ Namespace My
                 Return CType(Me("DaneaToBman_it_bman_cloud1_bManApi"),String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PasswordSmtp() As String
+            Get
+                Return CType(Me("PasswordSmtp"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
