@@ -4,7 +4,8 @@ Imports System.Windows.Forms
 Public Class Form1
     Private Sub Form1_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Activated fires each time the form regains focus. The empty-list check means the service
-        ' is queried only until the list gets any item, including the error placeholders below.
+        ' is queried only until the list gets any item, including the error placeholders below,
+        ' which closing the settings removes.
         If Procedure.chiaveapi <> "" And cmb.Items.Count = 0 Then
             'chiave api inserita, tento di leggere i magazzini
             cmb.Items.Clear()
@@ -91,7 +92,8 @@ Public Class Form1
     End Sub
     Private Sub controlla_importazione()
         If percorsodanea <> "" And chiaveapi <> "" Then
-            If chkarticoli.CheckState = CheckState.Unchecked And chkcampi.CheckState = CheckState.Unchecked And chkcontatti.CheckState = CheckState.Unchecked And chkgiacenza.CheckState = CheckState.Unchecked And chkimmagini.CheckState = CheckState.Unchecked And chkiva.CheckState = CheckState.Unchecked And chklistini.CheckState = CheckState.Unchecked Then
+            ' Giacenza and Immagini Articoli go only with the articles, so alone they export nothing.
+            If chkarticoli.CheckState = CheckState.Unchecked And chkcampi.CheckState = CheckState.Unchecked And chkcontatti.CheckState = CheckState.Unchecked And chkiva.CheckState = CheckState.Unchecked And chklistini.CheckState = CheckState.Unchecked Then
                 MsgBox("Non hai selezionato dati da esportare!", MsgBoxStyle.Exclamation, "Dati Bman")
             Else
                 leggi_impostazioni()
@@ -101,7 +103,6 @@ Public Class Form1
                     MsgBox("Connessione a Danea non riuscita. Chiudere il programma e riprovare.", vbExclamation, software_house)
                 Else
                     importazione_dati()
-                    MsgBox("Importazione eseguita!", vbInformation + vbOKOnly, software_house)
                 End If
 
             End If
@@ -138,18 +139,20 @@ Public Class Form1
             End If
 
             ProgressBar1.Visible = False
+            MsgBox("Importazione eseguita!", vbInformation + vbOKOnly, software_house)
 
         End If
 
     End Sub
 
     Private Sub ProcediConLesportazioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProcediConLesportazioneToolStripMenuItem.Click
-        controlla_importazione()
+        Button1_Click(sender, e)
 
     End Sub
 
     Private Sub ImpostazioniSoftwareToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImpostazioniSoftwareToolStripMenuItem.Click
         frmimpostazioni.ShowDialog()
+        If Not Button1.Enabled Then cmb.Items.Clear()
     End Sub
 
     Private Sub chkiva_CheckedChanged(sender As Object, e As EventArgs) Handles chkiva.CheckedChanged

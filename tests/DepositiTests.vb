@@ -26,5 +26,21 @@ Public Class DepositiTests
                  Assert.False(principale.Button1.Enabled)
                  Assert.False(principale.ProcediConLesportazioneToolStripMenuItem.Enabled)
              End Sub)
+
+        ' The key mended in the settings loads the deposits when the window is back.
+        Rispondendo(Sub()
+                        principale.ImpostazioniSoftwareToolStripMenuItem.PerformClick()
+                        Solleva(principale, "Activated")
+                    End Sub,
+                    New Action(Of Form)(Sub(f)
+                                            Dim impostazioni As frmimpostazioni = f
+                                            impostazioni.chiaveapit.Text = "chiave-attiva"
+                                            impostazioni.Button2.PerformClick()
+                                            f.Close()
+                                        End Sub), DialogResult.Yes)
+        SuUI(Sub()
+                 Assert.Equal({"Sede", "Negozio", "Outlet"}, principale.cmb.Items.Cast(Of String)())
+                 Assert.True(principale.Button1.Enabled)
+             End Sub)
     End Sub
 End Class

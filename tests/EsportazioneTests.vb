@@ -129,10 +129,24 @@ Public Class EsportazioneTests
     End Sub
 
     <Fact>
+    Public Sub Importa_in_Bman_dal_menu_mostra_e_svuota_gli_errori_come_il_pulsante()
+        Dim principale As Form1 = Attiva("V1")
+        Dim testi As List(Of String) = Rispondendo(Sub()
+                                                       principale.chkarticoli.Checked = True
+                                                       principale.ProcediConLesportazioneToolStripMenuItem.PerformClick()
+                                                   End Sub, DialogResult.Yes)
+        Assert.Equal({"Importazione eseguita!", "Articolo '' (IDArticolo 4): rifiutato da Bman (risposta 0)" & vbNewLine}, testi.Skip(1))
+        Assert.Equal("", Procedure.errori_log)
+    End Sub
+
+    <Fact>
     Public Sub Senza_dati_scelti_o_senza_impostazioni_lesportazione_non_parte()
         Dim principale As Form1 = Attiva()
         Dim testi As List(Of String) = Nothing
         Assert.Empty(Esporta(principale, testi))
+        Assert.Equal({"Non hai selezionato dati da esportare!"}, testi)
+        ' Stock and images go only with the articles.
+        Assert.Empty(Esporta(principale, testi, principale.chkgiacenza, principale.chkimmagini))
         Assert.Equal({"Non hai selezionato dati da esportare!"}, testi)
 
         SuUI(Sub() Procedure.chiaveapi = "")
