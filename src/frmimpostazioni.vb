@@ -112,16 +112,18 @@ Public Class frmimpostazioni
 
         Try
             ' WaitForExit makes the client package install only after the server installer closes.
-            ' A launch failure is ignored and the next installer still runs.
+            ' A launch failure is shown and the next installer still runs.
             Dim InstProces As Process = Process.Start(Application.StartupPath & "\Firebird-2.5.7.27050_0_Win32.exe")
             InstProces.WaitForExit()
         Catch ex As Exception
+            MsgBox("Installazione di Firebird non riuscita: " & ex.Message, MsgBoxStyle.Exclamation, software_house)
 
         End Try
         Try
             Dim InstProces As Process = Process.Start(Application.StartupPath & "\FirebirdSql.Data.FirebirdClient-5.5.0.0.msi")
             InstProces.WaitForExit()
         Catch ex As Exception
+            MsgBox("Installazione del driver Firebird non riuscita: " & ex.Message, MsgBoxStyle.Exclamation, software_house)
 
         End Try
 

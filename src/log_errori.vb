@@ -20,17 +20,19 @@ Public Class log_errori
 
             ' CurrentDeployment throws when the program was not installed through ClickOnce, and
             ' the Catch below then reports it.
-            Dim mail As New System.Net.Mail.MailMessage("sender@mail.example", "assistenza@helpdesk.example", "Errore DaneaToBman Versione " & Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString, "Errori: " & RichTextBox1.Text & vbNewLine & vbNewLine & "Dati Aggiuntivi: " & vbNewLine & "Chaive API: " & chiaveapi & vbNewLine & "Versione Danea: " & vbNewLine & versionedanea & vbNewLine & "Danea: " & vbNewLine & percorsodanea)
-            mail.Bcc.Add("developer@mail.example")
-            mail.Bcc.Add("info@vendor.example")
+            Using mail As New System.Net.Mail.MailMessage("sender@mail.example", "assistenza@helpdesk.example", "Errore DaneaToBman Versione " & Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString, "Errori: " & RichTextBox1.Text & vbNewLine & vbNewLine & "Dati Aggiuntivi: " & vbNewLine & "Chaive API: " & chiaveapi & vbNewLine & "Versione Danea: " & vbNewLine & versionedanea & vbNewLine & "Danea: " & vbNewLine & percorsodanea)
+                mail.Bcc.Add("developer@mail.example")
+                mail.Bcc.Add("info@vendor.example")
 
-            Dim SmtpMail As New System.Net.Mail.SmtpClient("smtp.mail.example", 25)
-            SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mail.example", My.Settings.PasswordSmtp)
-            SmtpMail.Port = 25
-            ' STARTTLS before the credentials and the log go out.
-            SmtpMail.EnableSsl = True
-            ' Send blocks the window until the SMTP server answers or the attempt fails.
-            SmtpMail.Send(mail)
+                Using SmtpMail As New System.Net.Mail.SmtpClient("smtp.mail.example", 25)
+                    SmtpMail.Credentials = New System.Net.NetworkCredential("sender@mail.example", My.Settings.PasswordSmtp)
+                    SmtpMail.Port = 25
+                    ' STARTTLS before the credentials and the log go out.
+                    SmtpMail.EnableSsl = True
+                    ' Send blocks the window until the SMTP server answers or the attempt fails.
+                    SmtpMail.Send(mail)
+                End Using
+            End Using
 
         Catch ex As Exception
 
