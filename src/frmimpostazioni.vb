@@ -7,8 +7,8 @@ Public Class frmimpostazioni
             .Multiselect = False
             .InitialDirectory = "C:\"
             .Filter = "File Danea (eft)|*.eft"
-            .ShowDialog()
-            If (.FileName = "") Then
+            ' Cancel leaves FileName as it was, the designer's "OpenFileDialog1" the first time.
+            If (.ShowDialog() <> DialogResult.OK Or .FileName = "") Then
             Else
                 Me.percorso.Text = .FileName
             End If

@@ -37,6 +37,15 @@ Public Class ImpostazioniTests
                  Assert.Equal("chiave-attiva", Procedure.chiaveapi)
                  Assert.Equal("V3", Procedure.versioneAnagrafica)
              End Sub)
+
+        ' Seleziona, then closing the file dialog without a choice, keeps the path.
+        testi = Rispondendo(Sub()
+                                Dim f As frmimpostazioni = Dialogo()
+                                f.Button1.PerformClick()
+                                Assert.Equal("/archivi/ditta è.eft", f.percorso.Text)
+                                f.Close()
+                            End Sub)
+        Assert.Equal({"Scegli Archivio Danea EasyFatt"}, testi)
     End Sub
 
     <Fact>
