@@ -69,8 +69,9 @@ Module Procedure
     End Function
 
     Public Sub leggi_impostazioni()
-        ' Reads the settings file as Form1_Load does, then builds both connection strings from
-        ' Percorso: Firebird for archives from 2017.36, OleDb for the older Access ones.
+        ' Reads the settings file as Form1_Load does, then builds the connection strings from
+        ' Percorso: Firebird for archives from 2017.36 (empty for the others, so that the size and
+        ' colour barcodes are read through OleDb), OleDb for the older Access ones.
         If System.IO.File.Exists("C:\DaneaToBman\Impostazioni.ini") Then
             percorsodanea = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "Percorso", "", False)
             versionedanea = IniRead("C:\DaneaToBman\Impostazioni.ini", "Impostazioni", "Versione", "", False)
@@ -79,7 +80,7 @@ Module Procedure
             If versioneAnagrafica = "" Then versioneAnagrafica = "V3"
         End If
 
-        str_conn_danea_new = "User=SYSDBA;Password=masterkey;Database=" & percorsodanea & ";DataSource=localhost;Port=3050;Dialect=3;Charset=UTF8;ServerType=0"
+        str_conn_danea_new = If(versionedanea <> "V", "User=SYSDBA;Password=masterkey;Database=" & percorsodanea & ";DataSource=localhost;Port=3050;Dialect=3;Charset=UTF8;ServerType=0", "")
         str_conn_danea_access = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & percorsodanea
     End Sub
 
