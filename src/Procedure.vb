@@ -358,8 +358,8 @@ Module Procedure
 
                 If dati.Rows.Count = 0 OrElse IsDBNull(dati.Rows(0)(0)) Then
                     ' With no barcode row, or a NULL barcode, the code is built from the article
-                    ' code, the size and the first four characters of the colour. For example, "ABC", "M" and "Rosso"
-                    ' give "ABC/M/Ross".
+                    ' code, the size and the first four characters of the colour. For example,
+                    ' "ABC", "M" and "Rosso" give "ABC/M/Ross".
                     arrCodBarre(x)(y) = codart & "/" & arrTaglieT(y) & "/" & Mid(arrColoriT(x), 1, 4)
                 Else
                     arrCodBarre(x)(y) = dati.Rows(0)(0)
