@@ -288,8 +288,6 @@ Module Procedure
             arrTaglieT(i) = isn(dati.Rows(i)("Taglia"))
         Next
 
-        Dim arearrTaglieT As New ArrayList(arrTaglieT)
-
         If versionedanea <> "V" Then
             dati = crea_table("SELECT * FROM " & dpa & "TArticoliColori" & dpa & " WHERE " & dpa & "IDArticolo" & dpa & "=" & idart & " ORDER BY " & dpa & "Colore" & dpa, con_danea_new)
         Else
@@ -301,8 +299,6 @@ Module Procedure
         For i As Integer = 0 To arrColoriT.Length - 1
             arrColoriT(i) = isn(dati.Rows(i)("Colore"))
         Next
-
-        Dim arrColoreC As New ArrayList(arrColoriT)
 
         Dim arrCodBarre(arrColoriT.Length - 1)() As String
 
@@ -419,8 +415,6 @@ Module Procedure
             arrTaglieT(i) = isn(dati.Rows(i)("Taglia"))
         Next
 
-        Dim arearrTaglieT As New ArrayList(arrTaglieT)
-
         If versionedanea <> "V" Then
             dati = crea_table("SELECT * FROM " & dpa & "TArticoliColori" & dpa & " WHERE " & dpa & "IDArticolo" & dpa & "=" & idart & " ORDER BY " & dpa & "Colore" & dpa, con_danea_new)
         Else
@@ -432,8 +426,6 @@ Module Procedure
         For i As Integer = 0 To arrColoriT.Length - 1
             arrColoriT(i) = isn(dati.Rows(i)("Colore"))
         Next
-
-        Dim arrColoreC As New ArrayList(arrColoriT)
 
         For x As Integer = 0 To arrColoriT.Length - 1
             For y As Integer = 0 To arrTaglieT.Length - 1
