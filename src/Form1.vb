@@ -32,14 +32,14 @@ Public Class Form1
                 Button1.Enabled = True
                 ProcediConLesportazioneToolStripMenuItem.Enabled = True
                 'parso e carico i depositi
-                Dim dictionary As New Dictionary(Of Integer, String)
+                Dim dictionary As Dictionary(Of Integer, String)
                 ' The keys must be integer strings, e.g. {"3":"Sede"} gives id 3 and name "Sede".
                 dictionary = Newtonsoft.Json.JsonConvert.DeserializeObject(Of Dictionary(Of Integer, String))(lista)
                 ' cmb_id (hidden) and cmb are filled in the same order, so index i in one matches
                 ' index i in the other.
                 For i As Integer = 0 To dictionary.Count - 1
                     cmb_id.Items.Add(dictionary.Keys(i).ToString)
-                    cmb.Items.Add(dictionary(dictionary.Keys(i).ToString))
+                    cmb.Items.Add(dictionary(dictionary.Keys(i)))
                 Next
 
                 ' Preselects the first warehouse so one is always chosen when the list is not
