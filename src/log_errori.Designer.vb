@@ -23,7 +23,7 @@ Partial Class log_errori
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.ProcediConLesportazioneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InviaLogPerAnalisiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UscitaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.MenuStrip1.SuspendLayout()
@@ -32,7 +32,7 @@ Partial Class log_errori
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProcediConLesportazioneToolStripMenuItem, Me.UscitaToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InviaLogPerAnalisiToolStripMenuItem, Me.UscitaToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(9, 3, 0, 3)
@@ -40,12 +40,12 @@ Partial Class log_errori
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'ProcediConLesportazioneToolStripMenuItem
+        'InviaLogPerAnalisiToolStripMenuItem
         '
-        Me.ProcediConLesportazioneToolStripMenuItem.Image = My.Resources.Resources.All_interno_del_computer_Risorse_di_rete
-        Me.ProcediConLesportazioneToolStripMenuItem.Name = "ProcediConLesportazioneToolStripMenuItem"
-        Me.ProcediConLesportazioneToolStripMenuItem.Size = New System.Drawing.Size(213, 28)
-        Me.ProcediConLesportazioneToolStripMenuItem.Text = "Invia log per analisi"
+        Me.InviaLogPerAnalisiToolStripMenuItem.Image = My.Resources.Resources.All_interno_del_computer_Risorse_di_rete
+        Me.InviaLogPerAnalisiToolStripMenuItem.Name = "InviaLogPerAnalisiToolStripMenuItem"
+        Me.InviaLogPerAnalisiToolStripMenuItem.Size = New System.Drawing.Size(213, 28)
+        Me.InviaLogPerAnalisiToolStripMenuItem.Text = "Invia log per analisi"
         '
         'UscitaToolStripMenuItem
         '
@@ -89,7 +89,7 @@ Partial Class log_errori
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents ProcediConLesportazioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InviaLogPerAnalisiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UscitaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
 End Class

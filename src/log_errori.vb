@@ -13,7 +13,7 @@ Public Class log_errori
 
     End Sub
 
-    Private Sub ProcediConLesportazioneToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProcediConLesportazioneToolStripMenuItem.Click
+    Private Sub InviaLogPerAnalisiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InviaLogPerAnalisiToolStripMenuItem.Click
 
         Try
 

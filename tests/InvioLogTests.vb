@@ -23,7 +23,7 @@ Public Class InvioLogTests
                                                        End Sub,
                                                        DialogResult.Yes, Nothing,
                                                        New Action(Of Form)(Sub(f)
-                                                                               CType(f, log_errori).ProcediConLesportazioneToolStripMenuItem.PerformClick()
+                                                                               CType(f, log_errori).InviaLogPerAnalisiToolStripMenuItem.PerformClick()
                                                                                f.Close()
                                                                            End Sub))
             Dim riga As String = "Articolo '' (IDArticolo 4): rifiutato da Bman (risposta 0)"
